@@ -1,0 +1,15 @@
+Public Class TitleTests
+    <Fact>
+    Sub TimerMovesOnToTheParametersScreen()
+        Environment.SetEnvironmentVariable("ProgramData", IO.Path.GetTempPath())
+        Dim screen As New title()
+        screen.Timer1.Interval = 10
+        Answer(Sub()
+                   screen.Show()
+                   WaitFor(Function() Application.OpenForms.OfType(Of VolParam).Any())
+               End Sub)
+        Assert.True(Application.OpenForms.OfType(Of VolParam).Any())
+        Assert.NotEqual(0.0, BI(1, 1, 1))
+        Assert.EndsWith("pinevol.chm", HelpFilePath)
+    End Sub
+End Class
