@@ -7,9 +7,9 @@ Module Main
 
     Public Enum SpeciesType
         unknown = 0
-        natural_loblolly
         natural_shortleaf
         natural_longleaf
+        natural_loblolly
         planted_longleaf
         planted_slash
         planted_loblolly
@@ -595,7 +595,7 @@ Module Main
 
             ' Sections are 4 ft long. A kerf is added after every fourth section, and also when
             ' less than 6 ft would remain above this cut. After each section the next length is
-            ' shortened by 2 ft until it fits below MERHT. The loop ends when not even a 2 ft
+            ' shortened by 2 ft until it fits at or below MERHT. The loop ends when not even a 2 ft
             ' section fits, so the last Vint call may use a 2 ft section.
             Do
                 If I Mod 4 = 0 Then
@@ -615,7 +615,7 @@ Module Main
                 LOG = BMTOPMIN
                 Do
                     If HSAW + LOG + SAWKERF > MERHT Then LOG = LOG - 2
-                Loop Until LOG < 2 Or HSAW + LOG + SAWKERF < MERHT
+                Loop Until LOG < 2 Or HSAW + LOG + SAWKERF <= MERHT
             Loop Until LOG < 2
 
         End If
