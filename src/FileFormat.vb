@@ -270,8 +270,7 @@ Friend Class FileFormat
             If (Species = SpeciesType.unknown) Or (dbhval <= 0) Or _
                 (hblcval >= tothtval) Or (tothtval <= 0) Then
                 AnError = True
-                ' This number counts records from the first data line, not lines in the file.
-                PrintLine(3, "ERROR:  Invalid data on line " & CStr(TreeCounter + 1))
+                PrintLine(3, "ERROR:  Invalid data on line " & CStr(FileLine))
 
                 If Species = SpeciesType.unknown Then
                     PrintLine(3, "   ==> Species code invalid or nonexistent model combination specified.")
@@ -354,8 +353,8 @@ PROBLEM:
     Private Sub btnFileSelect_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnFileSelect.Click
         Me.Hide()
         GetDataFiles()
-        ' Rebuilds the preview, line count and format list for the newly chosen files.
-        FileFormat_Load(Me, New System.EventArgs())
+        ' Rebuilds the preview, line count and format list when both new files were chosen.
+        If Len(InputFile) <> 0 And Len(OutputFile) <> 0 Then FileFormat_Load(Me, New System.EventArgs())
     End Sub
 
     Private Sub FileFormat_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
@@ -371,9 +370,9 @@ PROBLEM:
         FileOpen(1, InputFile, OpenMode.Input)
         Do While Not EOF(1)
             tmpstr = LineInput(1)
-            ' The preview gets lines only while the count is at most 100. Every line is still
-            ' counted, and LinesInFile becomes the upper bound for the last line to process.
-            If LinesInFile <= 100 Then
+            ' The preview gets the first 100 lines. Every line is still counted, and LinesInFile
+            ' becomes the upper bound for the last line to process.
+            If LinesInFile < 100 Then
                 txtInputFileEdit.Text = txtInputFileEdit.Text + tmpstr + vbCrLf
             End If
             LinesInFile = LinesInFile + 1

@@ -47,8 +47,6 @@ Friend Class Mode
 
     Private Sub interactivemode_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles interactivemode.Click
         Me.Visible = False
-        ' Cleared before the form is shown, as in batch mode.
-        InteractiveLoaded = False
         Interactive.Show()
     End Sub
 
