@@ -6,9 +6,11 @@ Imports System.Reflection
 ' as a user pressing Escape would, and keeps what each one said.
 Module Dialogs
     Public Seen As New List(Of String)
+    Private Closed As New List(Of Form)
 
     Sub Answer(ByVal action As Action)
         Seen.Clear()
+        Closed.Clear()
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick, AddressOf CloseModal
         closer.Start()
@@ -22,8 +24,11 @@ Module Dialogs
     Private Sub CloseModal(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                If Not Closed.Contains(f) Then
+                    Closed.Add(f)
+                    Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                End If
                 f.Close()
             End If
         Next
@@ -36,5 +41,30 @@ Module Dialogs
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
+    End Sub
+End Module
+
+' What the program's screens share: the default form instances, the folder named by ProgramData
+' and Module Main's parameters.
+Module Screens
+    Public ReadOnly Property Forms As Global.PINEVOL.My.MyProject.MyForms
+        Get
+            Return Global.PINEVOL.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' A new folder with the Pinevol subfolder that the installer makes, set as ProgramData.
+    Function NewDataFolder() As String
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "Pinevol"))
+        Environment.SetEnvironmentVariable("ProgramData", folder)
+        Return folder
+    End Function
+
+    ' The coefficient tables and the parameters screen's default values.
+    Sub Defaults()
+        dataload()
+        SawDBH = 10 : SawStumpHt = 1 : SawTop = 8 : SawInside = True
+        MerchDBH = 4 : MerchStumpHt = 0.5 : MerchTop = 3 : MerchInside = True
     End Sub
 End Module
