@@ -13,3 +13,17 @@ Public Class TitleTests
         Assert.EndsWith("pinevol.chm", HelpFilePath)
     End Sub
 End Class
+
+Public Class HelpFileTests
+    <Fact>
+    Sub HelpFileSitsBesideTheProgramWithItsContentsPageAndIndex()
+        Dim screen As New title()
+        screen.Show()
+        screen.Timer1.Enabled = False
+        screen.Hide()
+        Dim help = IO.File.ReadAllText(HelpFilePath, Text.Encoding.ASCII)
+        Assert.Contains("/pinevol.hhc", help)
+        Assert.Contains("/pinevol.htm", help)
+        Assert.Contains("/$FIftiMain", help)
+    End Sub
+End Class
