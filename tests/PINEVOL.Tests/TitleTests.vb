@@ -1,13 +1,15 @@
 Public Class TitleTests
     <Fact>
     Sub TimerMovesOnToTheParametersScreen()
-        Environment.SetEnvironmentVariable("ProgramData", IO.Path.GetTempPath())
+        NewDataFolder()
         Dim screen As New title()
         screen.Timer1.Interval = 10
+        ' Under Mono the parameters screen loads, and asks about volume.prm, after the tick.
         Answer(Sub()
                    screen.Show()
-                   WaitFor(Function() Application.OpenForms.OfType(Of VolParam).Any())
+                   WaitFor(Function() Seen.Any())
                End Sub)
+        Assert.Contains("could not be found", Seen.Single())
         Assert.True(Application.OpenForms.OfType(Of VolParam).Any())
         Assert.NotEqual(0.0, BI(1, 1, 1))
         Assert.EndsWith("pinevol.chm", HelpFilePath)
