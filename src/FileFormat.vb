@@ -357,7 +357,7 @@ PROBLEM:
         If Len(InputFile) <> 0 And Len(OutputFile) <> 0 Then FileFormat_Load(Me, New System.EventArgs())
     End Sub
 
-    Private Sub FileFormat_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Friend Sub FileFormat_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim tmpstr As String
         Dim Item As Integer
 

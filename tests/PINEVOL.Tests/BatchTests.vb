@@ -90,4 +90,22 @@ Public Class BatchTests
         Assert.Contains(Seen, Function(box) box.Contains("You cannot use batch mode without a data file."))
         Assert.True(Forms.Mode.Visible)
     End Sub
+
+    <Fact>
+    Sub BatchChosenAgainShowsTheNewFile()
+        Defaults()
+        Dim folder = NewDataFolder()
+        Dim trees = Path.Combine(folder, "trees.dat"), fixed = Path.Combine(folder, "fixed.dat")
+        File.WriteAllLines(trees, {"Plot 7", "id dbh hblc totht spc planted", "T1 12 30 70 131 0"})
+        File.WriteAllLines(fixed, {"id   dbh   hblc  totht spc p", "T01  12.0  30.0  70.0 131 0"})
+        Forms.Mode.Show()
+        Answer(Sub() Forms.Mode.batchmode.PerformClick(), trees, Path.Combine(folder, "trees.txt"))
+        Dim screen = Forms.FileFormat
+        screen.txtFirstLine.Text = "3"
+        screen.lstFormat.SelectedIndex = 7
+        Answer(Sub() screen.btnFileSelect.PerformClick())
+        Answer(Sub() Forms.Mode.batchmode.PerformClick(), fixed, Path.Combine(folder, "fixed.txt"))
+        Assert.Equal({fixed, Path.Combine(folder, "fixed.txt"), "1", "2", 0}, {screen.txtInfile.Text, screen.txtOutfile.Text, screen.txtFirstLine.Text, screen.txtLastLine.Text.Trim(), screen.lstFormat.SelectedIndex})
+        Assert.StartsWith("id   dbh", screen.txtInputFileEdit.Text)
+    End Sub
 End Class

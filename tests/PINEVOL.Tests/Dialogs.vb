@@ -3,14 +3,17 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Answers the modal windows (message boxes, file dialogs) that an action opens by closing them,
-' as a user pressing Escape would, and keeps what each one said.
+' as a user pressing Escape would, and keeps what each one said. File dialogs take the given
+' file names in turn, as typed into File name before Open or Save, while any are left.
 Module Dialogs
     Public Seen As New List(Of String)
     Private Closed As New List(Of Form)
+    Private Files As New Queue(Of String)
 
-    Sub Answer(ByVal action As Action)
+    Sub Answer(ByVal action As Action, ByVal ParamArray fileNames As String())
         Seen.Clear()
         Closed.Clear()
+        Files = New Queue(Of String)(fileNames)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick, AddressOf CloseModal
         closer.Start()
@@ -28,6 +31,12 @@ Module Dialogs
                     Closed.Add(f)
                     Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                    Dim fileName = f.Controls.OfType(Of ComboBox).FirstOrDefault(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown)
+                    If fileName IsNot Nothing AndAlso Files.Count > 0 Then
+                        fileName.Text = Files.Dequeue()
+                        f.Controls.OfType(Of Button).First(Function(button) button.Text = "Open" OrElse button.Text = "Save").PerformClick()
+                        Continue For
+                    End If
                 End If
                 f.Close()
             End If
