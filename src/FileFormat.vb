@@ -553,7 +553,7 @@ PROBLEM:
         ' Initialize the array of numbers...
         MaxNumbers = 5
 
-        Do While MaxNumbers > 0
+        Do While MaxNumbers > 0 And Pointer >= 1
             ' Loop backwards through
             ' the string until we encounter
             ' a digit.

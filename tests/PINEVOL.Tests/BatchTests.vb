@@ -84,6 +84,16 @@ Public Class BatchTests
     End Sub
 
     <Fact>
+    Sub LinesThatAreNotDataGiveTheirMessages()
+        Dim screen = Open({"Plot 7", "T1 12 30 70 131 0", "end"}, 0)
+        Answer(Sub() screen.btnCalculate.PerformClick())
+        Assert.Contains("All variables not present in data file.", Seen.Single())
+        screen.txtFirstLine.Text = "2"
+        Answer(Sub() screen.btnCalculate.PerformClick())
+        Assert.Contains("File line  3 is not readable as data.", Seen.Single())
+    End Sub
+
+    <Fact>
     Sub ReturnToFileCancelledShowsModeAgain()
         Dim screen = Open({"T1 12 30 70 131 0"}, 0)
         Answer(Sub() screen.btnFileSelect.PerformClick())
