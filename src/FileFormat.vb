@@ -352,9 +352,9 @@ PROBLEM:
 	
     Private Sub btnFileSelect_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnFileSelect.Click
         Me.Hide()
+        ' GetDataFiles rebuilds the preview, line count and format list when both new files were chosen.
+        BatchLoaded = False
         GetDataFiles()
-        ' Rebuilds the preview, line count and format list when both new files were chosen.
-        If Len(InputFile) <> 0 And Len(OutputFile) <> 0 Then FileFormat_Load(Me, New System.EventArgs())
     End Sub
 
     Friend Sub FileFormat_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

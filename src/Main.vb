@@ -1015,7 +1015,8 @@ L1:
             Delay.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Delay.Show()
             System.Windows.Forms.Application.DoEvents()
-            ' Mode hides the batch screen rather than closing it, so showing it again raises no Load.
+            ' Mode and Return to file hide the batch screen rather than closing it, so showing it again
+            ' raises no Load.
             If FileFormat.Created And Not BatchLoaded Then FileFormat.FileFormat_Load(Delay, New System.EventArgs())
             FileFormat.Show()
             Delay.Visible = False
