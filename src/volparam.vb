@@ -123,6 +123,7 @@ FileNums(0) = 1
             FileClose(FileNums)
 
         Catch
+            FileClose(1)
             MsgBox("The volume parameter file (volume.prm) could not be found.I'm going to make some assumptions. ")
             txt_smldbhS.Text = "10.0"
             txt_stmphtS.Text = "1.0"

@@ -25,5 +25,14 @@ Public Class ParametersTests
         Assert.Equal(12.0, Val(again.txt_smldbhS.Text))
         Assert.Equal(4.0, Val(again.txt_smltopM.Text))
         Assert.True(again.RadioTopOutsideS.Checked And again.RadioTopInsideM.Checked)
+
+        ' A file cut short loads the defaults, and saving over it still works.
+        IO.File.WriteAllText(IO.Path.Combine(folder, "Pinevol", "volume.prm"), "12" & vbCrLf & "1" & vbCrLf)
+        Dim cut As New VolParam()
+        Answer(Sub() cut.Show())
+        Assert.Contains("could not be found", Seen.Single())
+        cut.Save.Checked = True
+        cut.btnContinue.PerformClick()
+        Assert.Equal(8, IO.File.ReadAllLines(IO.Path.Combine(folder, "Pinevol", "volume.prm")).Length)
     End Sub
 End Class
