@@ -807,7 +807,10 @@ Module Main
                 Exit Sub
             End If
 
-            If HO = TOPDIA Then Exit Sub
+            If HO = TOPDIA Then
+                MERHT = 4.5
+                Exit Sub
+            End If
 
             MERHT = totht / 2
 
