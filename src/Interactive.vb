@@ -197,6 +197,7 @@ Friend Class Interactive
 		Dim bmp As Bitmap = New Bitmap(Me.ClientRectangle.Width, Me.ClientRectangle.Height)
 		Me.DrawToBitmap(bmp, Me.ClientRectangle)
 		e.Graphics.DrawImage(bmp, 1, 1)
+		bmp.Dispose()
 	End Sub
 	
 	Public Sub printfromfilemenu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles printfromfilemenu.Click
