@@ -87,6 +87,7 @@ Friend Class FileFormat
                 ErrorMsg = "Error in data column specification."
                 Err.Raise(1005, "Error in data column specification.")
             End If
+            ErrorMsg = ""
         End If
         ' end of FIXED format extra validations
 
@@ -342,6 +343,8 @@ CLEANUP:
         Exit Sub
 
 PROBLEM:
+        ' A failure that set no message, such as an output file that cannot be opened, shows its own.
+        If ErrorMsg = "" Then ErrorMsg = Err.Description
         MsgBox(Main.ErrorMsg, MsgBoxStyle.OKOnly)
         ' With no arguments FileClose closes every file opened with FileOpen, so whichever of 1, 2
         ' and 3 were open at the failure are released.
