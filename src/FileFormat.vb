@@ -43,12 +43,12 @@ Friend Class FileFormat
 
         Dim Data(5) As Double
         Dim mystr As String
-        Dim myfile As String
+        Dim TreeID As String
         Dim AnError As Boolean
 
         On Error GoTo PROBLEM
         AnError = False
-        myfile = ""
+        TreeID = ""
 
         If lstFormat.SelectedIndex = 7 Then
             ' Validate user entries for column locations in FIXED format option
@@ -120,8 +120,8 @@ Friend Class FileFormat
                 mystr = LineInput(1)
             Next
 
-            If ReadDelimited(myfile, Data) Then
-                Treeid_len = Len(myfile) + 5
+            If ReadDelimited(TreeID, Data) Then
+                Treeid_len = Len(TreeID) + 5
             Else
                 ErrorMsg = "All variables not present in data file."
                 Err.Raise(1002, "All variables not present in data file.")
@@ -154,14 +154,14 @@ Friend Class FileFormat
             ' and parse its fields to the dimensional variables
 
             If lstFormat.SelectedIndex >= 0 And lstFormat.SelectedIndex < 7 Then
-                If ReadDelimited(myfile, Data) = False Then
+                If ReadDelimited(TreeID, Data) = False Then
                     ErrorMsg = "File line " + Str(FileLine) + " is not readable as data."
                     Err.Raise(1004, "Line in file not readable as data.")
                 Else
                     ' Pads or cuts every ID to the width measured from the first data line.
                     ' Example: "T12" sets the width to 8, so a later ID "LONGTREEID1" prints as
                     ' "LONGTREE".
-                    myfile = VB.Left(myfile & Space(Treeid_len), Treeid_len)
+                    TreeID = VB.Left(TreeID & Space(Treeid_len), Treeid_len)
                 End If
             End If
 
@@ -221,7 +221,7 @@ Friend Class FileFormat
                         ErrorMsg = "File line " + Str(FileLine) + " is not readable as data."
                         Err.Raise(1004, "Line in file not readable as data.")
                     Else
-                        myfile = Mid(mystr, Treeid_start, Treeid_len)
+                        TreeID = Mid(mystr, Treeid_start, Treeid_len)
 
                         ' Val returns 0 for a blank or non-numeric slice. A missing dbh or total
                         ' height therefore falls into the <= 0 checks below, and a missing species
@@ -235,7 +235,7 @@ Friend Class FileFormat
             End Select
 
             ' The ID is written first, and the values row continues on the same report line.
-            Print(2, myfile)
+            Print(2, TreeID)
 
             ' Reset for every tree so a previous tree's species never carries over.
             Species = SpeciesType.unknown

@@ -11,7 +11,7 @@ Friend Class Interactive
 	''' </summary>
 	Private CalculationPerformed As Boolean
 	
-	Private Sub FileFormat_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+	Private Sub Interactive_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim Response As String = MsgBox("Are you sure that you want to quit PINEVOL?", MsgBoxStyle.YesNo)
 		
