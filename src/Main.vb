@@ -574,10 +574,9 @@ Module Main
                     LOG = NOLOGS
                     HSAW = HSAW + LOG + SAWKERF
 
-                    Dim m As Boolean = True
                     ' Each log is scaled by its inside bark diameter at the cut on its small end,
                     ' kerf included.
-                    CALCD(m, HSAW, dib, totht, CR, SP, dih)
+                    CALCD(True, HSAW, dib, totht, CR, SP, dih)
 
                     If RULE = 3 Then
                         VOL = VOL + Scrib(dih, LOG)
@@ -606,8 +605,7 @@ Module Main
                     HSAW = HSAW + LOG
                 End If
 
-                Dim m As Boolean = True
-                CALCD(m, HSAW, dib, totht, CR, SP, dih)
+                CALCD(True, HSAW, dib, totht, CR, SP, dih)
 
                 VOL = VOL + Vint(dih, LOG)
 
@@ -701,7 +699,7 @@ Module Main
             For N = 1 To 6
                 For M = 1 To 3
                     For K = 1 To 4
-                        BK(N, M, K) = (BI(N, M, K))
+                        BK(N, M, K) = BI(N, M, K)
                     Next K
                     EK(N, M) = EI(N, M)
                 Next M
@@ -1117,20 +1115,15 @@ L1:
 
     Public Function FileExist(ByVal fname As String) As Boolean
         Dim i As Short
-        Dim chandle() As Integer
         ' A file counts as existing only if it can be opened for reading. The file number is
         ' closed on both paths.
         Try
             i = FreeFile()
             FileExist = True
             FileOpen(i, fname, OpenMode.Input)
-            ReDim chandle(0)
-            chandle(0) = i
-            FileClose(chandle)
+            FileClose(i)
         Catch
-            ReDim chandle(0)
-            chandle(0) = i
-            FileClose(chandle)
+            FileClose(i)
             FileExist = False
         End Try
     End Function

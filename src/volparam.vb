@@ -63,12 +63,7 @@ Else
     PrintLine(1, "outside")
 End If
     
-Dim FileNums(0 To 0) As Integer
-
-
-FileNums(0) = 1
-
-         FileClose(FileNums)
+         FileClose(1)
 	End If
 	Mode.Show()
 	' The form is hidden rather than closed, so its instance and field values stay alive.
@@ -116,11 +111,7 @@ FileNums(0) = 1
             End If
 
 
-            Dim FileNums(0 To 0) As Integer
-
-
-            FileNums(0) = 1
-            FileClose(FileNums)
+            FileClose(1)
 
         Catch
             FileClose(1)
