@@ -406,7 +406,7 @@ PROBLEM:
         Next
 
         lstFormat.Items.Clear()
-        For Item = 1 To 8
+        For Item = 1 To NumberOfInputFormats
             lstFormat.Items.Add(InputFormats(Item))
         Next
         lstFormat.Text = InputFormats(1)

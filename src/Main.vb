@@ -41,7 +41,7 @@ Module Main
 
     Public OutputFile As String
 
-    Public InputFormats(8) As String
+    Public InputFormats(NumberOfInputFormats) As String
 
     ''' <summary>
     ''' These are per-species limits for crown ratio, dbh and total height, indexed 1 to 6 like the

@@ -9,9 +9,8 @@ Friend Class Mode
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 
         Dim action As String
-        ' Style 4 shows Yes and No buttons. The reply is held as text, so vbYes is converted to
-        ' text before comparing.
-        action = MsgBox("Are you sure that you want to quit PINEVOL?", 4)
+        ' The reply is held as text, so vbYes is converted to text before comparing.
+        action = MsgBox("Are you sure that you want to quit PINEVOL?", MsgBoxStyle.YesNo)
         ' End stops the whole program at once, without closing other forms.
         If action = CStr(vbYes) Then
             End
